@@ -32,7 +32,7 @@ Public Class MainForm
         xn.AppendChild(settings_node)
       End If
       CreateAttribute(settings_node, config, "logfolder", logFolder)
-      CreateAttribute(settings_node, config, "logtofile", logToFile)
+      CreateAttribute(settings_node, config, "logToFile", logToFile)
       config.Save(fName)
     End If
   End Sub

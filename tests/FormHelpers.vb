@@ -1,0 +1,28 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Opens MainForm as the program does and clicks its controls as a user would.
+Public Module FormHelpers
+
+  Public ReadOnly ConfigFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "pac_config.xml")
+
+  Public Function OpenForm() As MainForm
+    Dim form As New MainForm()
+    form.Show()
+    Application.DoEvents()
+    Return form
+  End Function
+
+  ' Calls a control's protected On<Event> method, as a mouse click or drag would.
+  Public Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal e As EventArgs)
+    Dim m As MethodInfo = GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
+    m.Invoke(target, New Object() {e})
+  End Sub
+
+  Public Function Field(ByVal form As MainForm, ByVal name As String) As Object
+    Return GetType(MainForm).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+  End Function
+
+End Module

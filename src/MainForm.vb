@@ -95,8 +95,8 @@ Public Class MainForm
       LogoutToolStripMenuItem.Enabled = False
     End If
 
-    If File.Exists("Resources\pac.png") Then
-      Me.BackgroundImage = Image.FromFile("Resources\pac.png")
+    If File.Exists(Path.Combine("Resources", "pac.png")) Then
+      Me.BackgroundImage = Image.FromFile(Path.Combine("Resources", "pac.png"))
     End If
     If Me.BackgroundImage Is Nothing Then
       Me.BackgroundImage = My.Resources.pac

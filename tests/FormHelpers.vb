@@ -21,6 +21,16 @@ Public Module FormHelpers
     m.Invoke(target, New Object() {e})
   End Sub
 
+  ' Lets the window manager answer: pumps events until the condition holds, for five seconds at most.
+  Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+    Dim deadline As Date = Date.Now.AddSeconds(5)
+    Do Until condition() OrElse Date.Now > deadline
+      Application.DoEvents()
+      Threading.Thread.Sleep(20)
+    Loop
+    Return condition()
+  End Function
+
   Public Function Field(ByVal form As MainForm, ByVal name As String) As Object
     Return GetType(MainForm).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
   End Function

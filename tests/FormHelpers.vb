@@ -15,9 +15,9 @@ Public Module FormHelpers
     Return form
   End Function
 
-  ' Calls a control's protected On<Event> method, as a mouse click or drag would.
-  Public Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal e As EventArgs)
-    Dim m As MethodInfo = GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
+  ' Calls a component's hidden On<Event> method, as a mouse click or drag would.
+  Public Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+    Dim m As MethodInfo = target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
     m.Invoke(target, New Object() {e})
   End Sub
 

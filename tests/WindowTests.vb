@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class WindowTests
   Implements IDisposable
@@ -35,8 +34,7 @@ Public Class WindowTests
     Assert.True(form.NotifyIcon1.Visible)
 
     ' Mono maps the window again but leaves Visible False, so the window manager's state is asserted.
-    GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-      Invoke(form.NotifyIcon1, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+    Raise(form.NotifyIcon1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
     Assert.True(WaitFor(Function() form.WindowState = FormWindowState.Normal))
     Assert.False(form.NotifyIcon1.Visible)
   End Sub

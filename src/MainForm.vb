@@ -1,6 +1,7 @@
 Imports System.Xml
 Imports System.IO
 Imports System.Drawing.Drawing2D
+Imports System.Security.Cryptography
 
 Public Class MainForm
   Inherits System.Windows.Forms.Form
@@ -45,6 +46,7 @@ Public Class MainForm
     If bLoggedIn Then
       web_browser.Visible = False
       ShowLoginControls()
+      bLoggedIn = False
     End If
 
     Me.LogoutToolStripMenuItem.Enabled = False
@@ -66,7 +68,11 @@ Public Class MainForm
 
         Dim user_node As XmlNode = config.DocumentElement.SelectSingleNode("//user")
         txt_username.Text = user_node.Attributes.GetNamedItem("name").Value
-        txt_password.Text = user_node.Attributes.GetNamedItem("pwd").Value
+        Try
+          txt_password.Text = System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(user_node.Attributes.GetNamedItem("pwd").Value), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As Exception When TypeOf ex Is FormatException Or TypeOf ex Is CryptographicException
+          txt_password.Text = user_node.Attributes.GetNamedItem("pwd").Value ' saved in plain text before it was protected
+        End Try
 
         chk_remember.Checked = True
       End If
@@ -121,7 +127,7 @@ Public Class MainForm
 
     Dim user_node As XmlNode = config.DocumentElement.SelectSingleNode("//user")
     CreateAttribute(user_node, config, "name", txt_username.Text)
-    CreateAttribute(user_node, config, "pwd", txt_password.Text)
+    CreateAttribute(user_node, config, "pwd", Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txt_password.Text), Nothing, DataProtectionScope.CurrentUser)))
 
     Dim settings_node As XmlNode = config.DocumentElement.SelectSingleNode("//settings")
     CreateAttribute(settings_node, config, "remember", chk_remember.Checked.ToString)
@@ -467,6 +473,7 @@ Public Class MainForm
     If bLoggedIn Then
       web_browser.Visible = False
       ShowLoginControls()
+      bLoggedIn = False
     End If
 
     Me.backButton.Visible = False

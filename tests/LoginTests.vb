@@ -50,7 +50,7 @@ Public Class LoginTests
     LogIn()
     Assert.Equal("localhost:8080", Config("//server", "address"))
     Assert.Equal("jo smith", Config("//user", "name"))
-    Assert.Equal("p&w", Config("//user", "pwd"))
+    Assert.NotEqual("p&w", Config("//user", "pwd"))
     Assert.False(form.txt_username.Visible)
     Assert.False(form.btn_login.Visible)
     Assert.True(form.backButton.Visible)
@@ -118,6 +118,12 @@ Public Class LoginTests
     Assert.True(form.chk_signin.Checked)
     Assert.False(form.btn_login.Visible)
     Assert.True(form.LogoutToolStripMenuItem.Enabled)
+    form.Close()
+
+    ' The sign-in saved the password protected; the next start reads it back.
+    Assert.NotEqual("pw", Config("//user", "pwd"))
+    form = OpenForm()
+    Assert.Equal("pw", form.txt_password.Text)
   End Sub
 
   <Fact>

@@ -253,7 +253,7 @@ Public Class MainForm
 
     Dim path As New GraphicsPath()
     Dim startH As Integer = 0
-    Dim topLeft0 As Point() = New Point() { _
+    Dim topPolygon As Point() = New Point() { _
     New Point(0, 47 + startH), _
     New Point(0, 40 + startH), _
     New Point(1, 37 + startH), _
@@ -324,7 +324,7 @@ Public Class MainForm
     New Point(261, 47 + startH)}
 
     startH = 21 + 304
-    Dim bottomRight0 As Point() = New Point() { _
+    Dim bottomPolygon As Point() = New Point() { _
     New Point(0, 0 + startH), _
     New Point(261, 0 + startH), _
     New Point(261, 11 + startH), _
@@ -396,16 +396,16 @@ Public Class MainForm
     New Point(0, 0 + startH)}
 
 
-    Dim bottomLeft0 As Point() = New Point() { _
+    Dim middlePolygon As Point() = New Point() { _
     New Point(0, 47), _
     New Point(0, startH), _
     New Point(262, startH), _
     New Point(262, 47)}
 
     path.StartFigure()
-    path.AddPolygon(topLeft0)
-    path.AddPolygon(bottomLeft0)
-    path.AddPolygon(bottomRight0)
+    path.AddPolygon(topPolygon)
+    path.AddPolygon(middlePolygon)
+    path.AddPolygon(bottomPolygon)
 
     path.CloseFigure()
 

@@ -464,9 +464,9 @@ Public Class MainForm
   End Sub
 
   Private Sub homeButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles homeButton.Click
-    Dim login_url As String
-    login_url = "http://" & txt_server.Text & "/pac_user.htm"
-    web_browser.Url = New Uri(login_url)
+    Dim home_url As String
+    home_url = "http://" & txt_server.Text & "/pac_user.htm"
+    web_browser.Url = New Uri(home_url)
   End Sub
 
   Private Sub logoutButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles logoutButton.Click
